@@ -58,7 +58,7 @@ Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs A
         
         decimal_result = any2dec
         
-        If Valid_Text(decimal_result) Then 'Checks Number Validity and puts number into acceptable range
+        If Valid_Text(decimal_result) AndAlso decimal_result <> 0 Then 'Checks Number Validity and puts number into acceptable range
             Dec2Any(decimal_result) 'Actual conversion is taking place here
         End If
         
@@ -75,7 +75,7 @@ Function any2dec() As Integer
     
     base_from = CShort(BaseFrom_Text.Text)
     Dim loopcount As Short
-    Dim multiplier As Single
+    Dim multiplier As Double
     Dim digitval As Short
     Dim [char] As String
     

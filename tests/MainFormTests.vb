@@ -44,6 +44,22 @@ Public Class MainFormTests
     End Sub
 
     <Fact>
+    Public Sub Convert_GivesZeroAsFourZerosInAnyBase()
+        RunProgram(Sub(form)
+                       Assert.Equal("0000", Convert(form, "0", "10", "2"))
+                   End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Convert_IsExactUpToTheLimitAndRefusesOneOver()
+        RunProgram(Sub(form)
+                       Assert.Equal("3B9AC9FF", Convert(form, "999999999", "10", "16"))
+                       Assert.Equal("0000", Convert(form, "1000000001", "10", "16"))
+                       Assert.True(form.Text1.Visible)
+                   End Sub)
+    End Sub
+
+    <Fact>
     Public Sub PresetOptions_PutTheirBaseInTheBaseBox()
         RunProgram(Sub(form)
                        form._FromHexOpt_0.PerformClick()
