@@ -19,7 +19,7 @@ Private Function BaseCheck() As Integer
     Dim kount, base_val, number_valid, base_from As Short
     Dim digit As String
     
-    base_from = CShort(BaseFrom_Text.Text)
+    base_from = Val(BaseFrom_Text.Text)
     
     base_val = 0
     bit_offset = 0
@@ -73,13 +73,13 @@ Function any2dec() As Integer
 
     Dim base_from As Short
     
-    base_from = CShort(BaseFrom_Text.Text)
+    base_from = Val(BaseFrom_Text.Text)
     Dim loopcount As Short
     Dim multiplier As Double
     Dim digitval As Short
     Dim [char] As String
     
-    Dim temp As Integer 'Can handle up to 999,999,999 for calculations.
+    Dim temp As Double 'Sums past the Integer range are cut to Integer.MaxValue below, so they get the range message.
     
     multiplier = 1
     
@@ -92,7 +92,7 @@ Function any2dec() As Integer
         
     Next loopcount
     
-    any2dec = temp
+    If temp < Integer.MaxValue Then any2dec = temp Else any2dec = Integer.MaxValue
     
     
 End Function
@@ -105,8 +105,8 @@ Private Function Valid_Text(ByVal Decimal_Number As Integer) As Short
     'This function validates the number to be within limits, and displays appropriate message if not
 
     Dim Base_From, Base_To
-    Base_From = BaseFrom_Text.Text
-    Base_To = BaseTo_Text.Text
+    Base_From = Val(BaseFrom_Text.Text)
+    Base_To = Val(BaseTo_Text.Text)
     Valid_Text = 0
     'If the 'Decimal_Number is >= 0 and < 1,000,000,001, and the bases are within range:
     If Decimal_Number > -1 And Decimal_Number < 1000000001 And Base_To > 1 And Base_To < 38 And Base_From > 1 And Base_From < 38 Then
@@ -138,7 +138,7 @@ Function Dec2Any(ByVal number As Integer) As String
     Dim Dec_Interim As Integer
     Dim valid_digits As String
     
-    Base_To = BaseTo_Text.Text
+    Base_To = Val(BaseTo_Text.Text)
     
     ' The digit alphabet is cut to the first Base_To symbols, so a remainder always indexes a
     ' digit of that base.

@@ -31,6 +31,8 @@ Public Class MainFormTests
                        Assert.True(form.Text2.Visible)
                        Convert(form, "18", "9", "2")
                        Assert.False(form.Text2.Visible)
+                       Convert(form, "18", "", "2")
+                       Assert.True(form.Text2.Visible)
                    End Sub)
     End Sub
 
@@ -39,6 +41,9 @@ Public Class MainFormTests
         RunProgram(Sub(form)
                        Convert(form, "255", "10", "16")
                        Assert.Equal("0000", Convert(form, "255", "10", "38"))
+                       Assert.True(form.Text1.Visible)
+                       Convert(form, "255", "10", "16")
+                       Assert.Equal("0000", Convert(form, "255", "10", "x"))
                        Assert.True(form.Text1.Visible)
                    End Sub)
     End Sub
@@ -55,6 +60,9 @@ Public Class MainFormTests
         RunProgram(Sub(form)
                        Assert.Equal("3B9AC9FF", Convert(form, "999999999", "10", "16"))
                        Assert.Equal("0000", Convert(form, "1000000001", "10", "16"))
+                       Assert.True(form.Text1.Visible)
+                       Convert(form, "999999999", "10", "16")
+                       Assert.Equal("0000", Convert(form, "FFFFFFFFFF", "16", "2"))
                        Assert.True(form.Text1.Visible)
                    End Sub)
     End Sub
