@@ -15,15 +15,12 @@ Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As
 ''' </summary>
 Private Function BaseCheck() As Integer
     
-    Dim bit_offset, bit_count As Object
     Dim kount, base_val, number_valid, base_from As Short
     Dim digit As String
     
     base_from = Val(BaseFrom_Text.Text)
     
     base_val = 0
-    bit_offset = 0
-    bit_count = 1
     
     For kount = Len(Number_Text.Text) To 1 Step -1
     
@@ -197,56 +194,48 @@ End Function
 
 Private Sub ToBinOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToBinOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = ToBinOpt.GetIndex(eventSender)
         BaseTo_Text.Text = "2" '"To Base" = Binary
     End If
 End Sub
 
 Private Sub ToOctOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToOctOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = ToOctOpt.GetIndex(eventSender)
         BaseTo_Text.Text = "8" '"To Base" = Octal
     End If
 End Sub
 
 Private Sub ToDecOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToDecOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = ToDecOpt.GetIndex(eventSender)
         BaseTo_Text.Text = "10" '"To Base" = Decimal
     End If
 End Sub
 
 Private Sub ToHexOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles ToHexOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = ToHexOpt.GetIndex(eventSender)
         BaseTo_Text.Text = "16" '"To Base" = Hexadecimal
     End If
 End Sub
 
 Private Sub FromBinOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FromBinOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = FromBinOpt.GetIndex(eventSender)
         BaseFrom_Text.Text = "2" '"From Base" = Binary
     End If
 End Sub
 
 Private Sub FromOctOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FromOctOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = FromOctOpt.GetIndex(eventSender)
         BaseFrom_Text.Text = "8" '"From Base" = Octal
     End If
 End Sub
 
 Private Sub FromDecOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FromDecOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = FromDecOpt.GetIndex(eventSender)
         BaseFrom_Text.Text = "10" '"From Base" = Decimal
     End If
 End Sub
 
 Private Sub FromHexOpt_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles FromHexOpt.CheckedChanged
     If eventSender.Checked Then
-        Dim Index As Short = FromHexOpt.GetIndex(eventSender)
         BaseFrom_Text.Text = "16" '"From Base" = Hexadecimal
     End If
 End Sub

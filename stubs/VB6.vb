@@ -30,13 +30,6 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             AddHandler button.CheckedChanged, AddressOf Member_CheckedChanged
         End Sub
 
-        Public Function GetIndex(ByVal button As RadioButton) As Short
-            For Each member In members
-                If member.Value Is button Then Return member.Key
-            Next
-            Throw New ArgumentException("The button is not a member of this array.")
-        End Function
-
         Private Sub Member_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs)
             RaiseEvent CheckedChanged(sender, e)
         End Sub
