@@ -177,14 +177,14 @@ Dim Count As Object
 TmpStr = UCase(TmpStr)
 
 For Count = 65 To 90 'These correspond to 'A-Z' in the ASC-II array
-    If CStr(Chr(Count)) = TmpStr Then
+    If Chr(Count) = TmpStr Then
         DigitValue = Asc(TmpStr) - 55
     End If
 Next Count
 
 ' Convert "0"-"9" to 0-9
 For Count = 48 To 57
-    If CStr(Chr(Count)) = TmpStr Then
+    If Chr(Count) = TmpStr Then
         DigitValue = Asc(TmpStr) - 48 'Using Subtraction for the OFFSET 'or'
     End If
 Next Count
