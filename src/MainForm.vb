@@ -15,26 +15,26 @@ Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As
 ''' </summary>
 Private Function BaseCheck() As Integer
     
-    Dim kount, base_val, number_valid, base_from As Short
+    Dim kount, largest_digit, digitval, base_from As Short
     Dim digit As String
     
     base_from = Val(BaseFrom_Text.Text)
     
-    base_val = 0
+    largest_digit = 0
     
     For kount = Len(Number_Text.Text) To 1 Step -1
     
         digit = Mid(Number_Text.Text, kount, 1)
-        number_valid = DigitValue(digit)
+        digitval = DigitValue(digit)
         
         ' Only the largest digit matters, so scan order has no effect on the result.
-        If number_valid > base_val Then
-            base_val = number_valid
+        If digitval > largest_digit Then
+            largest_digit = digitval
         End If
     
     Next kount
 
-    If base_from > base_val Then
+    If base_from > largest_digit Then
         BaseCheck = 1
         Text2.Visible = False
         
