@@ -15,16 +15,16 @@ Private Sub MainForm_Load(ByVal eventSender As System.Object, ByVal eventArgs As
 ''' </summary>
 Private Function BaseCheck() As Integer
     
-    Dim kount, largest_digit, digitval, base_from As Short
+    Dim loopcount, largest_digit, digitval, base_from As Short
     Dim digit As String
     
     base_from = Val(BaseFrom_Text.Text)
     
     largest_digit = 0
     
-    For kount = Len(Number_Text.Text) To 1 Step -1
+    For loopcount = Len(Number_Text.Text) To 1 Step -1
     
-        digit = Mid(Number_Text.Text, kount, 1)
+        digit = Mid(Number_Text.Text, loopcount, 1)
         digitval = DigitValue(digit)
         
         ' Only the largest digit matters, so scan order has no effect on the result.
@@ -32,7 +32,7 @@ Private Function BaseCheck() As Integer
             largest_digit = digitval
         End If
     
-    Next kount
+    Next loopcount
 
     If base_from > largest_digit Then
         BaseCheck = 1
@@ -132,7 +132,7 @@ Function Dec2Any(ByVal number As Integer) As String
 
     Dim res As String
     Dim Base_To As Short
-    Dim Dec_Interim As Integer
+    Dim remainder As Integer
     Dim valid_digits As String
     
     Base_To = Val(BaseTo_Text.Text)
@@ -143,9 +143,9 @@ Function Dec2Any(ByVal number As Integer) As String
 
     While number    'Same as number <> 0
 
-        Dec_Interim = number Mod Base_To
+        remainder = number Mod Base_To
         number = number \ Base_To
-        res = Mid(valid_digits, Dec_Interim + 1, 1) & res
+        res = Mid(valid_digits, remainder + 1, 1) & res
 
     End While
 
@@ -170,22 +170,22 @@ End Function
 ''' Maps one character to its digit value: "0"-"9" give 0-9 and "A"-"Z" give 10-35,
 ''' case-insensitive. Any other character, or an empty string, returns 0, the function's default.
 ''' </summary>
-Private Function DigitValue(ByVal TmpStr As String) As Short
+Private Function DigitValue(ByVal digit As String) As Short
 
 Dim Count As Object
 
-TmpStr = UCase(TmpStr)
+digit = UCase(digit)
 
 For Count = 65 To 90 'These correspond to 'A-Z' in the ASC-II array
-    If Chr(Count) = TmpStr Then
-        DigitValue = Asc(TmpStr) - 55
+    If Chr(Count) = digit Then
+        DigitValue = Asc(digit) - 55
     End If
 Next Count
 
 ' Convert "0"-"9" to 0-9
 For Count = 48 To 57
-    If Chr(Count) = TmpStr Then
-        DigitValue = Asc(TmpStr) - 48 'Using Subtraction for the OFFSET 'or'
+    If Chr(Count) = digit Then
+        DigitValue = Asc(digit) - 48 'Using Subtraction for the OFFSET 'or'
     End If
 Next Count
 
